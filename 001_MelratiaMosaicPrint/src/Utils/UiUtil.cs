@@ -1,0 +1,24 @@
+using System.Windows;
+using System.Windows.Controls;
+
+namespace Melratia.Mosaic.Print.Utils
+{
+	/// <summary>
+	/// ***CLASSE DI UTILITY UiUtil***
+	/// </summary>
+	public class UiUtil
+	{
+
+		public static void UpdateSize(FrameworkElement element, double availableWidth)
+		{
+			// The Viewbox only hosts the element for one measure and arrange pass at the given
+			// width, with 2000 as the height bound.
+			Viewbox child = new Viewbox { Child = element };
+			child.Measure(new Size(availableWidth, 2000.0));
+			child.Arrange(new Rect(0.0, 0.0, availableWidth, 2000.0));
+			child.UpdateLayout();
+			// Detaching the element lets it be given a new parent afterwards.
+			child.Child = null;
+		}
+	}
+}
