@@ -1,8 +1,3 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports Mosaic.Designer.Resources.My.Resources
-Imports Xunit
-
 Public Class ResourcesTests
 
     <Fact>
