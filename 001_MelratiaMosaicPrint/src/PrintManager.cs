@@ -47,6 +47,7 @@ namespace Melratia.Mosaic.Print
 				// Both local queues and network connections count, so a machine with only shared
 				// printers still reports installed printers.
 				HasInstalledPrinters = installedPrinters.Any();
+				installedPrinters.Dispose();
 
 				// The dialog starts on the default queue and its default ticket, so printing works
 				// without the user ever opening the settings dialog.
@@ -249,9 +250,10 @@ namespace Melratia.Mosaic.Print
 				}
 			}
 			catch {
-				// Failures outside the print call itself, such as reading capabilities, are not
-				// shown to the user and only disable printing.
+				// Failures outside the print call itself, such as reading capabilities, disable
+				// printing and are shown to the user as a printer error.
 				StampaPossibile = false;
+				MessageBox.Show(global::Mosaic.Designer.Resources.My.Resources.Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
 			}
 		}
 

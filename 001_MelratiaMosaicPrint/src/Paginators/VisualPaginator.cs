@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Globalization;
 using System.Linq;
 using System.Printing;
+using System.Security;
 using System.Windows;
 using System.Windows.Controls;
 using System.Windows.Documents;
@@ -140,13 +141,14 @@ namespace Melratia.Mosaic.Print.Paginators
         }
 
         /// <summary>
-        /// Example: drawing 2300 high, content height 900 gives Ceiling(2.56) = 3 rows.
+        /// The grid starts at 0, so rows reach the drawing's bottom edge. Example: bottom at 2300,
+        /// content height 900 gives Ceiling(2.56) = 3 rows.
         /// </summary>
         private int GetVerticalPageCount()
         {
             if (IsDrawingNotNull())
             {
-                int pageCount = (int)Math.Ceiling(GetDrawingBounds().Height / pageContentSize.Height);
+                int pageCount = (int)Math.Ceiling(GetDrawingBounds().Bottom / pageContentSize.Height);
                 return pageCount;
             }
             else
@@ -175,12 +177,13 @@ namespace Melratia.Mosaic.Print.Paginators
             DoEvents();
 
             // pageNumber is 0-based here. Header and footer receive it 1-based.
-            var pageVisual = pageInfos[pageNumber].Page;
+            var pageVisual = new DrawingVisual();
+            using (var dc = pageVisual.RenderOpen()) dc.DrawDrawing(pageInfos[pageNumber].Page.Drawing);
             var page = new DocumentPage(pageVisual, PageSize, FrameRect, FrameRect);
 
             // The header must go in before the footer. InsertHeader shifts the page's whole
             // drawing down, and that would also move an already added footer. Both calls rewrite
-            // the stored page visual in place.
+            // this copy of the page visual, so the stored page stays as built for the next call.
             if (!string.IsNullOrEmpty(HeaderTemplate)) InsertHeader(pageNumber + 1, page);
             if (!string.IsNullOrEmpty(FooterTemplate)) InsertFooter(pageNumber + 1, page);
 
@@ -380,7 +383,7 @@ namespace Melratia.Mosaic.Print.Paginators
         {
             if (IsDrawingNotNull())
             {
-                int pageCount = (int)Math.Ceiling(GetDrawingBounds().Width / pageContentSize.Width);
+                int pageCount = (int)Math.Ceiling(GetDrawingBounds().Right / pageContentSize.Width);
                 return pageCount;
             }
             else
@@ -439,12 +442,12 @@ namespace Melratia.Mosaic.Print.Paginators
                 ;
 
             // Label keys are filled only on page 1 and removed on all other pages. This runs after
-            // the page markers are replaced.
+            // the page markers are replaced. Values are escaped, as they go into XAML.
             foreach (var label in reportSettings.Labels)
             {
                 if (currentPageNumber == 1)
                 {
-                    result = result.Replace(label.Key, label.Value);
+                    result = result.Replace(label.Key, SecurityElement.Escape(label.Value));
                 }
                 else
                 {
