@@ -94,16 +94,16 @@ namespace Melratia.Mosaic.Print.Paginators
                     var deltaY = r * pageContentSize.Height;
 
                     var visual = new DrawingVisual();
-                    var pageCountentBounds = new Rect(deltaX, deltaY, pageContentSize.Width, pageContentSize.Height);
+                    var pageContentBounds = new Rect(deltaX, deltaY, pageContentSize.Width, pageContentSize.Height);
                     using (var dc = visual.RenderOpen())
                     {
-                        CreatePageVisual(pageCountentBounds, _drawingVisual, dc);
+                        CreatePageVisual(pageContentBounds, _drawingVisual, dc);
                     }
 
                     // Only pages in the first or last row or column are tested and dropped when
                     // empty. Interior pages are always kept, even when empty, so the grid keeps
                     // its shape.
-                    var isEmpty = (r == 0 || r == verticalPageCount - 1 || c == 0 || c == horizontalPageCount - 1) && reportSettings.IsPageEmpty(pageCountentBounds);
+                    var isEmpty = (r == 0 || r == verticalPageCount - 1 || c == 0 || c == horizontalPageCount - 1) && reportSettings.IsPageEmpty(pageContentBounds);
                     if (!isEmpty)
                     {
                         // Each (Row, Column) is added at most once. The neighbour lookups depend
@@ -114,7 +114,7 @@ namespace Melratia.Mosaic.Print.Paginators
                             Row = r,
                             Page = visual,
                             PageNumber = pageInfos.Count + 1,
-                            IsEmpty = reportSettings.IsPageEmpty(pageCountentBounds),
+                            IsEmpty = reportSettings.IsPageEmpty(pageContentBounds),
                             IsBorderPage = r == 0 || r == verticalPageCount - 1 || c == 0 || c == horizontalPageCount - 1,
                         });
                     }
@@ -128,14 +128,14 @@ namespace Melratia.Mosaic.Print.Paginators
         /// origin. Example: slice X 1000, origin 40 gives deltaX -960, so source 1000..1500 lands
         /// at 40..540. Nothing is popped; closing the context ends the pushes.
         /// </summary>
-        private void CreatePageVisual(Rect pageCountentBounds, DrawingVisual source, DrawingContext dc)
+        private void CreatePageVisual(Rect pageContentBounds, DrawingVisual source, DrawingContext dc)
         {
-            var deltaX = pageImageableArea.OriginWidth - pageCountentBounds.X;
-            var deltaY = pageImageableArea.OriginHeight - pageCountentBounds.Y;
+            var deltaX = pageImageableArea.OriginWidth - pageContentBounds.X;
+            var deltaY = pageImageableArea.OriginHeight - pageContentBounds.Y;
 
             dc.PushOpacityMask(Brushes.White);
             dc.PushTransform(new TranslateTransform(deltaX, deltaY));
-            dc.PushClip(new RectangleGeometry(pageCountentBounds));
+            dc.PushClip(new RectangleGeometry(pageContentBounds));
 
             dc.DrawDrawing(source.Drawing);
         }
