@@ -13,12 +13,12 @@ namespace Melratia.Mosaic.Print.Utils
 		{
 			// The Viewbox only hosts the element for one measure and arrange pass at the given
 			// width, with 2000 as the height bound.
-			Viewbox child = new Viewbox { Child = element };
-			child.Measure(new Size(availableWidth, 2000.0));
-			child.Arrange(new Rect(0.0, 0.0, availableWidth, 2000.0));
-			child.UpdateLayout();
+			Viewbox viewbox = new Viewbox { Child = element };
+			viewbox.Measure(new Size(availableWidth, 2000.0));
+			viewbox.Arrange(new Rect(0.0, 0.0, availableWidth, 2000.0));
+			viewbox.UpdateLayout();
 			// Detaching the element lets it be given a new parent afterwards.
-			child.Child = null;
+			viewbox.Child = null;
 		}
 	}
 }
