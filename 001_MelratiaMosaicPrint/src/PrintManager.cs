@@ -12,7 +12,7 @@ using System.Windows.Shapes;
 using System.Windows.Xps;
 using Melratia.Mosaic.ComPlc;
 using Melratia.Mosaic.Print.Paginators;
-using Mosaic.Designer.Resources.My;
+using Mosaic.Designer.Resources.My.Resources;
 
 namespace Melratia.Mosaic.Print
 {
@@ -60,10 +60,8 @@ namespace Melratia.Mosaic.Print
 					StampaPossibile = false;
 				}
 			}
-			catch (Exception e) {
-				string strMessage = e.Message;
-				// The message is captured but not shown; the only outward effect is
-				// StampaPossibile becoming false.
+			catch {
+				// Nothing is shown; the only outward effect is StampaPossibile becoming false.
 				StampaPossibile = false;
 			}
 		}
@@ -146,12 +144,12 @@ namespace Melratia.Mosaic.Print
 					newWidth = 0.0;
 					newHeight = 0.0;
 					StampaPossibile = false;
-					MessageBox.Show(global::Mosaic.Designer.Resources.My.Resources.Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
+					MessageBox.Show(Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
 				}
 			}
 			catch {
 				StampaPossibile = false;
-				MessageBox.Show(global::Mosaic.Designer.Resources.My.Resources.Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
+				MessageBox.Show(Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
 			}
 
 			return outInfo;
@@ -253,7 +251,7 @@ namespace Melratia.Mosaic.Print
 				// Failures outside the print call itself, such as reading capabilities, disable
 				// printing and are shown to the user as a printer error.
 				StampaPossibile = false;
-				MessageBox.Show(global::Mosaic.Designer.Resources.My.Resources.Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
+				MessageBox.Show(Labels.PrinterError, "Error", MessageBoxButton.OK, MessageBoxImage.Hand);
 			}
 		}
 

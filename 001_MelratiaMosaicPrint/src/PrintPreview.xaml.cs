@@ -1,5 +1,6 @@
 using System.Windows;
 using System.Windows.Controls;
+using Mosaic.Designer.Resources.My.Resources;
 
 namespace Melratia.Mosaic.Print
 {
@@ -16,7 +17,7 @@ namespace Melratia.Mosaic.Print
 		/// <summary>
 		/// Specialized data source with designer time capabilities for labels.
 		/// </summary>
-		public global::Mosaic.Designer.Resources.My.Resources.Labels UILabels
+		public Labels UILabels
 		{
 			// Every window exposes the same shared label instance for binding.
 			get
@@ -28,7 +29,7 @@ namespace Melratia.Mosaic.Print
 		/// <summary>
 		/// resource labels.
 		/// </summary>
-		private static global::Mosaic.Designer.Resources.My.Resources.Labels _labels = new global::Mosaic.Designer.Resources.My.Resources.Labels();
+		private static Labels _labels = new Labels();
 
 
 		/// <summary>
